@@ -102,8 +102,10 @@ Module modMYOBPricing
                     oClCustomListID.MoveNext()
                 End While
             End If
+            Return True
         Catch ex As Exception
             MsgBox("Unhandled error loading MYOB Pricing" & vbNewLine & ex.Message)
+            Return False
         End Try
     End Function
 End Module
