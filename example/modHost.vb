@@ -4,7 +4,7 @@
 Public Module modHost
 
     ' The local MariaDB and the user that stubs/myob.sql makes; the first argument replaces it.
-    Const sDefaultConnection As String = "Server=localhost;Database=MYOB;User ID=myob;Password=myob"
+    Public Const sDefaultConnection As String = "Server=localhost;Database=MYOB;User ID=myob;Password=myob"
 
     Sub Main(ByVal args As String())
         Dim clMYOBConnection As ADODB.Connection = OpenDatabase(If(args.Length > 0, args(0), sDefaultConnection))

@@ -54,12 +54,12 @@ Namespace USDBTransfer
 
         ''' <summary>
         ''' The newest version listed for category/product in the update feed: lines of
-        ''' "category/product=major.minor.build.revision" in updates.txt beside this assembly, or in
+        ''' "category/product=major.minor.build.revision" in updates.txt beside the program, or in
         ''' the file that the UPDATE_FEED environment variable names. 0.0.0.0 when it is not listed.
         ''' </summary>
         Public Function GetLatestVersion(ByVal sProduct As String, ByVal sCategory As String) As VersionDef
             Dim sFeed As String = Environment.GetEnvironmentVariable("UPDATE_FEED")
-            If String.IsNullOrEmpty(sFeed) Then sFeed = Path.Combine(Path.GetDirectoryName(GetType(Version).Assembly.Location), "updates.txt")
+            If String.IsNullOrEmpty(sFeed) Then sFeed = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "updates.txt")
             Dim oLatest As New System.Version(0, 0, 0, 0)
             For Each sLine As String In File.ReadAllLines(sFeed)
                 Dim aParts As String() = sLine.Split("="c)
