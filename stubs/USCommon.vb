@@ -1,6 +1,5 @@
 ' Stand-in for USCommon, the maker's common library, which is not to be had here.
 ' Only the members the plug-in calls: settings kept in the registry, and combo items.
-Imports Microsoft.Win32
 
 Namespace USCommon
 

@@ -1,9 +1,6 @@
 ' Stand-in for USDBTransfer, the maker's library, which is not to be had here. Only the members
 ' the plug-in calls: the licence server (which can't be had, so every request is refused), the
 ' update feed (read from a small file instead of the maker's server) and the host's database handle.
-Imports System.IO
-Imports System.Security.Cryptography
-Imports System.Text
 
 Namespace USDBTransfer
 

@@ -1,5 +1,3 @@
-Imports System.IO
-Imports System.Reflection
 Imports MySqlConnector
 
 ' Module state and the registry are shared, so the tests run one at a time.

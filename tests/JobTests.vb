@@ -1,8 +1,3 @@
-Imports System.ComponentModel
-Imports System.Drawing
-Imports System.IO
-Imports System.Reflection
-
 ' One test for each job of shared/JOBS.md, then the rules that the jobs rest on.
 <Collection("Host")>
 Public Class JobTests
