@@ -114,7 +114,7 @@ Public Class frmOptions
             PriceLevelAQtyBreak1.Visible = True
 
         Catch ex As Exception
-
+            MsgBox("Unable to load the custom list values" & vbNewLine & ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 

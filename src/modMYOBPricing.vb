@@ -101,6 +101,7 @@ Module modMYOBPricing
 
                     oClCustomListID.MoveNext()
                 End While
+                oClCustomListID.Close()
             End If
             Return True
         Catch ex As Exception
