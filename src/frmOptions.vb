@@ -101,6 +101,7 @@ Public Class frmOptions
                 End While
 
                 clCommon.LoadComboItems(matrix_custom_value, Rs, "id", "name", "", "")
+                Rs.Close()
                 Dim cItem As New USCommon.ComboItem
                 cItem.id = 0
                 cItem.name = "**Default**"
